@@ -32,11 +32,12 @@ Public Class JobTests
     Public Sub Start_RefusesUnlistedPortAndPortThatCannotBeOpened()
         Run(Sub()
                 PortNumber = 0
-                Environment.SetEnvironmentVariable("MSCOMM_COM1", "/nonexistent/COM1")
+                Record(koeoSignal)
                 Dim splash As New frmSplash
                 splash.Show()
                 CType(splash.Controls("spsPort"), ComboBox).Text = "COM9"
                 Click(splash.cmdOK)
+                Environment.SetEnvironmentVariable("MSCOMM_COM1", "/nonexistent/COM1")
                 CType(splash.Controls("spsPort"), ComboBox).Text = "COM1"
                 Click(splash.cmdOK)
                 Assert.Equal({"Неправильный номер COM-порта!", "Неправильный номер COM-порта!"}, Messages)
