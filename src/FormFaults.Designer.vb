@@ -56,7 +56,7 @@ Partial Class FormFaults
         '
         'cmdSave
         '
-        Me.cmdSave.Location = New System.Drawing.Point(350, 372)
+        Me.cmdSave.Location = New System.Drawing.Point(344, 372)
         Me.cmdSave.Name = "cmdSave"
         Me.cmdSave.Size = New System.Drawing.Size(92, 26)
         Me.cmdSave.Text = "Сохранить"
@@ -90,6 +90,7 @@ Partial Class FormFaults
         Me.Controls.Add(Me.txtKOEOfaults)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "FormFaults"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Результаты тестов"
         Me.ResumeLayout(False)
         Me.PerformLayout()
