@@ -96,13 +96,17 @@ Module Driver
         Dim splash As New frmSplash
         splash.Show()
         Click(splash.Label2)
-        Dim boxes() As TextBox = {splash.txtKorA, splash.txtKorB, splash.txtSredA, splash.txtSredB,
-                                  splash.txtDlinA, splash.txtDlinB, splash.txtSeparatA, splash.txtSeparatB}
+        Dim boxes() As TextBox = TimingBoxes(splash)
         For index As Integer = 0 To 7
             boxes(index).Text = If(timing, ShortTiming)(index)
         Next
         Click(splash.cmdOK)
         Return Application.OpenForms.OfType(Of frmMain)().Single(Function(form) form.Visible)
+    End Function
+
+    Function TimingBoxes(ByVal splash As frmSplash) As TextBox()
+        Return {splash.txtKorA, splash.txtKorB, splash.txtSredA, splash.txtSredB,
+                splash.txtDlinA, splash.txtDlinB, splash.txtSeparatA, splash.txtSeparatB}
     End Function
 
     Sub Click(ByVal control As Control)

@@ -63,8 +63,7 @@ Public Class JobTests
                 Record(koeoSignal)
                 Dim splash As New frmSplash
                 splash.Show()
-                Dim boxes() As TextBox = {splash.txtKorA, splash.txtKorB, splash.txtSredA, splash.txtSredB,
-                                          splash.txtDlinA, splash.txtDlinB, splash.txtSeparatA, splash.txtSeparatB}
+                Dim boxes() As TextBox = TimingBoxes(splash)
                 Assert.DoesNotContain(boxes, Function(box) box.Visible)
                 Assert.Equal({"30", "70", "150", "250", "350", "450", "550", "650"}, boxes.Select(Function(box) box.Text))
                 Click(splash.Label2)
