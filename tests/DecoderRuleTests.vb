@@ -2,7 +2,6 @@
 ''' The rules of the decoders and their error paths that the job tests don't take.
 ''' </summary>
 Public Class DecoderRuleTests
-    Private Const Lead As String = "0 300" & vbLf
 
     <Fact>
     Public Sub Koeo_DropsShortPulsesAndKeepsCountOverPausesOutsideRanges()

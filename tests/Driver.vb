@@ -12,6 +12,8 @@ Module Driver
     Public Const DigitPause As Integer = 300
     Public Const CodePause As Integer = 600
     Public Const SeparatorPause As Integer = 900
+    ' Low before the first pulse of a recording.
+    Public Const Lead As String = "0 300" & vbLf
     ' KorA, KorB, SredA, SredB, DlinA, DlinB, SeparatA, SeparatB, in ticks.
     Public ReadOnly ShortTiming() As String = {"4", "16", "22", "38", "50", "70", "80", "100"}
 

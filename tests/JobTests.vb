@@ -2,10 +2,11 @@
 ''' One test for each job that the program offers, from the start window on.
 ''' </summary>
 Public Class JobTests
-    Private Const Lead As String = "0 300" & vbLf
     ' Hard codes 23 and 31, the separator, memory code 41.
     Private ReadOnly koeoSignal As String = Lead & Code("23", CodePause) & Code("31", SeparatorPause) &
                                             Code("1", SeparatorPause) & Code("41", 0)
+    ' Hard code 23, the separator, memory code 41.
+    Private ReadOnly shortKoeoSignal As String = Lead & Code("23", SeparatorPause) & Code("1", SeparatorPause) & Code("41", 0)
     ' Engine identification (3 pulses), the single pulse for the throttle, then the codes.
     Private ReadOnly koerStart As String = Lead & Code("3", 2000) & Code("1", 2500)
 
@@ -94,7 +95,7 @@ Public Class JobTests
     <Fact>
     Public Sub OutputStateTest_FollowsKoeoCodesForItsTicks()
         Run(Sub()
-                Dim window = Start(Lead & Code("23", SeparatorPause) & Code("1", SeparatorPause) & Code("41", 0))
+                Dim window = Start(shortKoeoSignal)
                 Click(window.cmdKOEO)
                 window.chkAct.Checked = True
                 Click(window.cmdKOEOstart)
@@ -158,7 +159,7 @@ Public Class JobTests
     <Fact>
     Public Sub Results_ShowsLastKoeoAndKoerAndSavesThemInLowerCase()
         Run(Sub()
-                Dim window = Start(Lead & Code("23", SeparatorPause) & Code("1", SeparatorPause) & Code("41", 0))
+                Dim window = Start(shortKoeoSignal)
                 Click(window.cmdKOEO)
                 Click(window.cmdKOEOstart)
                 WaitFor(Function() Messages.Count = 1, "the end of the KOEO test")
