@@ -314,7 +314,13 @@ Error1:
             ' The file is reopened for each code and scanned from the top. Only the first line
             ' whose first three characters equal the code is shown. A code with no matching line
             ' adds nothing to txtFaults, but it still appears in txtMassiv.
+            Err.Clear()
             FileOpen(1, System.IO.Directory.GetCurrentDirectory() & "\EECIV_faults.txt", OpenMode.Input)
+            ' Under Resume Next a failed open would send every EOF test into the loop body.
+            If Err.Number <> 0 Then
+                MsgBox("Файл EECIV_faults.txt не найден!")
+                Exit For
+            End If
             Do While Not EOF(1)
                 FaultLine = LineInput(1)
                 ' A line shorter than three characters makes Substring fail. Under Resume Next the
@@ -347,7 +353,12 @@ Error1:
             End If
             Found = False
             Me.txtMassiv.Text = Me.txtMassiv.Text & KOERFaults(Index) & ","
+            Err.Clear()
             FileOpen(2, System.IO.Directory.GetCurrentDirectory() & "\EECIV_faults.txt", OpenMode.Input)
+            If Err.Number <> 0 Then
+                MsgBox("Файл EECIV_faults.txt не найден!")
+                Exit For
+            End If
             Do While Not EOF(2)
                 FaultLine = LineInput(2)
                 FaultCode = FaultLine.Substring(0, 3)
@@ -379,7 +390,12 @@ Error1:
             End If
             Found = False
             Me.txtMassiv.Text = Me.txtMassiv.Text & Balans(Index) & ","
+            Err.Clear()
             FileOpen(3, System.IO.Directory.GetCurrentDirectory() & "\EECIV_faults.txt", OpenMode.Input)
+            If Err.Number <> 0 Then
+                MsgBox("Файл EECIV_faults.txt не найден!")
+                Exit For
+            End If
             Do While Not EOF(3)
                 FaultLine = LineInput(3)
                 FaultCode = FaultLine.Substring(0, 3)

@@ -106,6 +106,13 @@ Module Driver
         Return Application.OpenForms.OfType(Of frmMain)().Single(Function(form) form.Visible)
     End Function
 
+    ''' <summary>
+    ''' Makes an empty folder the current one, where the program finds no EECIV_faults.txt.
+    ''' </summary>
+    Sub LeaveTableFolder()
+        IO.Directory.SetCurrentDirectory(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FordAdapter.Tests.empty")).FullName)
+    End Sub
+
     Function TimingBoxes(ByVal splash As frmSplash) As TextBox()
         Return {splash.txtKorA, splash.txtKorB, splash.txtSredA, splash.txtSredB,
                 splash.txtDlinA, splash.txtDlinB, splash.txtSeparatA, splash.txtSeparatB}

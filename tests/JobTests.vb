@@ -50,8 +50,7 @@ Public Class JobTests
     <Fact>
     Public Sub Start_EndsWithoutFaultTable()
         Run(Sub()
-                Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FordAdapter.Tests.empty"))
-                IO.Directory.SetCurrentDirectory(folder.FullName)
+                LeaveTableFolder()
                 ' As the program starts: Run returns once the program ends.
                 Application.Run(New frmSplash)
                 Assert.Equal({"Файл EECIV_faults.txt не найден!"}, Messages)
@@ -88,6 +87,14 @@ Public Class JobTests
                 Assert.Equal({"Считывание кодов окончено"}, Messages)
                 Assert.Equal({"023", "031", "010", "041"}, Codes(window.txtFaults))
                 Assert.StartsWith("023 Датчик положения дроссельной заслонки", window.txtFaults.Text)
+                AssertIdle(window)
+
+                ' The table gone after the start: the read still ends.
+                LeaveTableFolder()
+                Click(window.cmdKOEO)
+                Click(window.cmdKOEOstart)
+                WaitFor(Function() Messages.Count = 3, "the end of the second KOEO test")
+                Assert.Equal({"Считывание кодов окончено", "Файл EECIV_faults.txt не найден!"}, Messages.Skip(1))
                 AssertIdle(window)
             End Sub)
     End Sub
@@ -140,6 +147,14 @@ Public Class JobTests
                 Dim lines = window.txtFaults.Lines
                 Assert.Equal({"023", "200"}, Codes(window.txtFaults))
                 Assert.Equal("Тест баланса цилиндров", lines(Array.FindIndex(lines, Function(line) line.StartsWith("200")) - 1))
+                AssertIdle(window)
+
+                ' The table gone after the start: both reads still end.
+                LeaveTableFolder()
+                Click(window.cmdKOER)
+                Click(window.cmdKOERStart)
+                WaitFor(Function() Messages.Count = 4, "the end of the second balance test", 60)
+                Assert.Equal({"Файл EECIV_faults.txt не найден!", "Тест баланса цилиндров окончен", "Файл EECIV_faults.txt не найден!"}, Messages.Skip(1))
                 AssertIdle(window)
             End Sub)
     End Sub
