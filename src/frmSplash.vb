@@ -24,23 +24,32 @@ Partial Public Class frmSplash
                 PortNumber = 3
             Case "COM4"
                 PortNumber = 4
+            Case Else
+                PortNumber = 0
         End Select
 
-        ' Each box must hold a whole number from -32768 to 32767, or CShort throws before the port
-        ' is checked. The values are read even when the boxes are hidden.
-        KorA = CShort(Me.txtKorA.Text)
-        KorB = CShort(Me.txtKorB.Text)
-        SredA = CShort(Me.txtSredA.Text)
-        SredB = CShort(Me.txtSredB.Text)
-        DlinA = CShort(Me.txtDlinA.Text)
-        DlinB = CShort(Me.txtDlinB.Text)
-        SeparatA = CShort(Me.txtSeparatA.Text)
-        SeparatB = CShort(Me.txtSeparatB.Text)
+        ' Each box must hold a whole number from -32768 to 32767, or CShort throws and the values
+        ' are refused before the port is checked. The values are read even when the boxes are
+        ' hidden.
+        Try
+            KorA = CShort(Me.txtKorA.Text)
+            KorB = CShort(Me.txtKorB.Text)
+            SredA = CShort(Me.txtSredA.Text)
+            SredB = CShort(Me.txtSredB.Text)
+            DlinA = CShort(Me.txtDlinA.Text)
+            DlinB = CShort(Me.txtDlinB.Text)
+            SeparatA = CShort(Me.txtSeparatA.Text)
+            SeparatB = CShort(Me.txtSeparatB.Text)
+        Catch exc As SystemException
+            MsgBox(" Неправильное значение тайминга!")
+            fmMain.Dispose()
+            Exit Sub
+        End Try
 
-        ' Only COM1 to COM4 set PortNumber, so any other text leaves its earlier value, which is 0
-        ' on the first click.
+        ' Only COM1 to COM4 set PortNumber; any other text sets it to 0.
         If Not (PortNumber = 1 Or PortNumber = 2 Or PortNumber = 3 Or PortNumber = 4) Then
             MsgBox(" Неправильный номер COM-порта!")
+            fmMain.Dispose()
             Exit Sub
         End If
 
@@ -54,6 +63,7 @@ Partial Public Class frmSplash
         Catch exc As System.Runtime.InteropServices.COMException
             Msg = " Неправильный номер COM-порта!"
             MsgBox(Msg)
+            fmMain.Dispose()
             Exit Sub
         End Try
 

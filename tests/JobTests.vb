@@ -68,6 +68,10 @@ Public Class JobTests
                 Assert.Equal({"30", "70", "150", "250", "350", "450", "550", "650"}, boxes.Select(Function(box) box.Text))
                 Click(splash.Label2)
                 Assert.All(boxes, Sub(box) Assert.True(box.Visible))
+                boxes(2).Text = ""
+                Click(splash.cmdOK)
+                Assert.Equal({"Неправильное значение тайминга!"}, Messages)
+                Assert.True(splash.Visible)
                 For index As Integer = 0 To 7
                     boxes(index).Text = ShortTiming(index)
                 Next
