@@ -28,10 +28,13 @@ Public Class FormFaults
             Dim sw As IO.StreamWriter = IO.File.AppendText(strPath)
 
 
-            strTextOfFaults = txtKOEOfaults.Text
-            sw.WriteLine(strTextOfFaults.ToLower)
-            sw.WriteLine(txtKOERfaults.Text.ToLower)
-            sw.Close()
+            Try
+                strTextOfFaults = txtKOEOfaults.Text
+                sw.WriteLine(strTextOfFaults.ToLower)
+                sw.WriteLine(txtKOERfaults.Text.ToLower)
+            Finally
+                sw.Close()
+            End Try
 
         End If
     End Sub
