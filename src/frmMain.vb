@@ -86,7 +86,7 @@ Error1:
     ''' high build timeImpulse and ticks with DSR low build timePause. Each run is judged when the
     ''' line changes level.
     ''' </summary>
-    Private Sub Timer1_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOEOTimer.Elapsed
+    Private Sub KOEOTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOEOTimer.Elapsed
         Dim time As Integer
         Dim IsLowFrequence As Boolean = False
         Dim CleanCodeLine As String
