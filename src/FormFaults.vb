@@ -16,7 +16,6 @@ Public Class FormFaults
         If (SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
             Dim strPath As String
-            Dim strTextOfFaults As String
             strPath = SaveFileDialog1.FileName
 
             If System.IO.File.Exists(strPath) Then
@@ -29,8 +28,7 @@ Public Class FormFaults
 
 
             Try
-                strTextOfFaults = txtKOEOfaults.Text
-                sw.WriteLine(strTextOfFaults.ToLower)
+                sw.WriteLine(txtKOEOfaults.Text.ToLower)
                 sw.WriteLine(txtKOERfaults.Text.ToLower)
             Finally
                 sw.Close()

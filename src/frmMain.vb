@@ -89,9 +89,7 @@ Error1:
     Private Sub KOEOTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOEOTimer.Elapsed
         Dim time As Integer
         Dim IsLowFrequence As Boolean = False
-        Dim CleanCodeLine As String
         Dim IsHiFrequence As Boolean = False
-        Dim Cleaning As Int64
         Me.txtPulse.Text = "Pulse: " + Str(puLse)
         Me.txtImpulse.Text = "Impulse: " + Str(timeImpulse)
         Counter = Counter + 1
@@ -116,10 +114,8 @@ Error1:
             ' ends the read first whenever digits are pending. The stored entry is then just the
             ' pending pulse count, which may be "0". 1100 ticks is about 11 s.
             If timePause > 1100 And flagSeparator = True Then
-                CleanCodeLine = CStr(puLse)
-                CodeAll = CodeAll + CleanCodeLine
+                CodeAll = CodeAll + CStr(puLse)
                 Me.txtMsg.Text = CodeAll
-                CleanCodeLine = ""
                 txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                 Faults(I) = CodeAll
                 CodeAll = ""
@@ -143,10 +139,8 @@ Error1:
             ElseIf timePause > 600 And CodeAll <> "" And flagSeparator = True Then
                 ' Normal end: more than 600 ticks (about 6 s) of low after the separator while
                 ' digits are pending. The pending pulse count becomes the last digit.
-                CleanCodeLine = CStr(puLse)
-                CodeAll = CodeAll + CleanCodeLine
+                CodeAll = CodeAll + CStr(puLse)
                 Me.txtMsg.Text = CodeAll
-                CleanCodeLine = ""
                 txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                 Faults(I) = CodeAll
                 CodeAll = ""
@@ -185,13 +179,11 @@ Error1:
 
 
         If IsHiFrequence Then
-            Cleaning = timePause
-
             ' Judges the low run that just ended. Only the first high tick after a pause sees a
             ' nonzero timePause, because timePause is zeroed at the end of this block. The cases
             ' are tried in order and the first match wins. For example, 2 pulses, a Sred pause, 1
             ' pulse, a Sred pause, 3 pulses and then a Dlin pause store "213".
-            Select Case Cleaning
+            Select Case timePause
                 Case Is < KorA
                     Me.txtNonStPause.Text = "МеньшеМин: " + Str(timePause)
                     timePause = 0
@@ -204,20 +196,16 @@ Error1:
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     puLse = 0
                 Case DlinA To DlinB
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     Faults(I) = CodeAll
@@ -232,11 +220,9 @@ Error1:
                     ' That code is stored and a fixed "010" entry is added after it. Later
                     ' separator pauses just drop the digits in progress.
                     If flagSeparator = False And CodeAll <> "" Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
                         txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
-                        CleanCodeLine = ""
                         Faults(I) = CodeAll
                         CodeAll = ""
                         I = I + 1
@@ -443,10 +429,8 @@ Error1:
     Private Sub KOERTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOERTimer.Elapsed
         Dim time As Integer
         Dim IsLowFrequence As Boolean = False
-        Dim CleanCodeLine As String
         Dim Counters As Int16
         Dim IsHiFrequence As Boolean = False
-        Dim Strong As Int64
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
@@ -501,10 +485,8 @@ Error1:
             ' Ends the KOER read after 600 ticks (about 6 s) of low once at least one digit is
             ' collected. The pending pulse count becomes the last digit.
             If timePause > 600 And Len(CodeAll) >= 1 Then
-                CleanCodeLine = CStr(puLse)
-                CodeAll = CodeAll + CleanCodeLine
+                CodeAll = CodeAll + CStr(puLse)
                 Me.txtMsg.Text = CodeAll
-                CleanCodeLine = ""
                 KOERFaults(I) = CodeAll
                 CodeAll = ""
                 Me.KOERTimer.Enabled = False
@@ -548,9 +530,7 @@ Error1:
 
 
         If IsHiFrequence Then
-            Strong = timePause
-
-            Select Case Strong
+            Select Case timePause
                 Case Is < KorA
                     Me.txtNonStPause.Text = "МеньшеМин: " + Str(timePause)
                     timePause = 0
@@ -561,20 +541,16 @@ Error1:
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     puLse = 0
                 Case DlinA To DlinB
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     KOERFaults(I) = CodeAll
@@ -630,9 +606,7 @@ Error1:
     Private Sub balansTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles balansTimer.Elapsed
         Dim time As Integer
         Dim IsLowFrequence As Boolean = False
-        Dim CleanCodeLine As String
         Dim IsHiFrequence As Boolean = False
-        Dim Strong As Int64
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
@@ -652,10 +626,8 @@ Error1:
             ' has been seen.
             If timePause > 700 And (puLse > 0 Or Len(CodeAll) >= 1) Then
 
-                CleanCodeLine = CStr(puLse)
-                CodeAll = CodeAll + CleanCodeLine
+                CodeAll = CodeAll + CStr(puLse)
                 Me.txtMsg.Text = CodeAll
-                CleanCodeLine = ""
                 Balans(I) = CodeAll
                 CodeAll = ""
                 Me.balansTimer.Enabled = False
@@ -678,9 +650,7 @@ Error1:
 
 
         If IsHiFrequence Then
-            Strong = timePause
-
-            Select Case Strong
+            Select Case timePause
                 Case Is < KorA
                     Me.txtNonStPause.Text = "МеньшеМин: " + Str(timePause)
                     timePause = 0
@@ -691,10 +661,8 @@ Error1:
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     puLse = 0
                 ' This long pause is capped at 680 ticks instead of DlinB, and there is no
@@ -704,10 +672,8 @@ Error1:
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
                     If puLse <> 0 Then
-                        CleanCodeLine = CStr(puLse)
-                        CodeAll = CodeAll + CleanCodeLine
+                        CodeAll = CodeAll + CStr(puLse)
                         Me.txtMsg.Text = CodeAll
-                        CleanCodeLine = ""
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     Balans(I) = CodeAll

@@ -12,10 +12,8 @@ Partial Public Class frmSplash
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim fmMain As New frmMain
-        Dim Porty As String
-        Porty = spsPort.Text
 
-        Select Case Porty
+        Select Case spsPort.Text
             Case "COM1"
                 PortNumber = 1
             Case "COM2"
@@ -54,15 +52,13 @@ Partial Public Class frmSplash
         End If
 
         fmMain.comPort.CommPort = CShort(PortNumber)
-        Dim Msg As String
 
         ' The port is opened only as a test and closed again so the main window can open it
         ' itself.
         Try
             fmMain.comPort.PortOpen = True
         Catch exc As System.Runtime.InteropServices.COMException
-            Msg = " Неправильный номер COM-порта!"
-            MsgBox(Msg)
+            MsgBox(" Неправильный номер COM-порта!")
             fmMain.Dispose()
             Exit Sub
         End Try
