@@ -88,8 +88,8 @@ Error1:
     ''' </summary>
     Private Sub KOEOTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOEOTimer.Elapsed
         Dim time As Integer
-        Dim IsLowFrequence As Boolean = False
-        Dim IsHiFrequence As Boolean = False
+        Dim IsDsrLow As Boolean = False
+        Dim IsDsrHigh As Boolean = False
         Me.txtPulse.Text = "Pulse: " + Str(puLse)
         Me.txtImpulse.Text = "Impulse: " + Str(timeImpulse)
         Counter = Counter + 1
@@ -99,16 +99,16 @@ Error1:
         Me.lblTimer.Text = time & " сек"
 
         If Me.comPort.DSRHolding Then
-            IsHiFrequence = True
+            IsDsrHigh = True
             timeImpulse = timeImpulse + 1
             Me.lblInd.Visible = True
         Else
-            IsHiFrequence = False
+            IsDsrHigh = False
 
         End If
 
         If Not Me.comPort.DSRHolding Then
-            IsLowFrequence = True
+            IsDsrLow = True
             timePause = timePause + 1
             ' This branch is reached only with CodeAll empty, because the 600-tick branch below
             ' ends the read first whenever digits are pending. The stored entry is then just the
@@ -163,10 +163,10 @@ Error1:
             End If
             Me.lblInd.Visible = False
         Else
-            IsLowFrequence = False
+            IsDsrLow = False
         End If
 
-        If IsLowFrequence Then
+        If IsDsrLow Then
             ' A high run counts as one pulse only if it lasted strictly more than KorA and less
             ' than KorB ticks, so shorter and longer runs are dropped. timeImpulse is cleared on
             ' every low tick, so only the first low tick after a high run can count it.
@@ -178,7 +178,7 @@ Error1:
         End If
 
 
-        If IsHiFrequence Then
+        If IsDsrHigh Then
             ' Judges the low run that just ended. Only the first high tick after a pause sees a
             ' nonzero timePause, because timePause is zeroed at the end of this block. The cases
             ' are tried in order and the first match wins. For example, 2 pulses, a Sred pause, 1
@@ -428,9 +428,9 @@ Error1:
 
     Private Sub KOERTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOERTimer.Elapsed
         Dim time As Integer
-        Dim IsLowFrequence As Boolean = False
+        Dim IsDsrLow As Boolean = False
         Dim Counters As Int16
-        Dim IsHiFrequence As Boolean = False
+        Dim IsDsrHigh As Boolean = False
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
@@ -439,15 +439,15 @@ Error1:
 
 
         If Me.comPort.DSRHolding Then
-            IsHiFrequence = True
+            IsDsrHigh = True
             timeImpulse = timeImpulse + 1
             Me.lblInd.Visible = True
         Else
-            IsHiFrequence = False
+            IsDsrHigh = False
         End If
 
         If Not Me.comPort.DSRHolding Then
-            IsLowFrequence = True
+            IsDsrLow = True
             timePause = timePause + 1
             ' Engine identification runs once per test, because EngineID is set inside. A first
             ' group of at least two pulses followed by more than 150 ticks (about 1.5 s) of low
@@ -517,10 +517,10 @@ Error1:
             End If
             Me.lblInd.Visible = False
         Else
-            IsLowFrequence = False
+            IsDsrLow = False
         End If
 
-        If IsLowFrequence Then
+        If IsDsrLow Then
             If timeImpulse > KorA And timeImpulse < KorB Then
                 puLse = puLse + 1
                 timeImpulse = 0
@@ -529,7 +529,7 @@ Error1:
         End If
 
 
-        If IsHiFrequence Then
+        If IsDsrHigh Then
             Select Case timePause
                 Case Is < KorA
                     Me.txtNonStPause.Text = "МеньшеМин: " + Str(timePause)
@@ -605,22 +605,22 @@ Error1:
     End Sub
     Private Sub balansTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles balansTimer.Elapsed
         Dim time As Integer
-        Dim IsLowFrequence As Boolean = False
-        Dim IsHiFrequence As Boolean = False
+        Dim IsDsrLow As Boolean = False
+        Dim IsDsrHigh As Boolean = False
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
         If Me.comPort.DSRHolding Then
-            IsHiFrequence = True
+            IsDsrHigh = True
             timeImpulse = timeImpulse + 1
             Me.lblInd.Visible = True
         Else
-            IsHiFrequence = False
+            IsDsrHigh = False
             Me.lblInd.Visible = False
         End If
 
         If Not Me.comPort.DSRHolding Then
-            IsLowFrequence = True
+            IsDsrLow = True
             timePause = timePause + 1
             ' The balance test ends after 700 ticks (about 7 s) of low, once any pulse or digit
             ' has been seen.
@@ -640,7 +640,7 @@ Error1:
             End If
         End If
 
-        If IsLowFrequence Then
+        If IsDsrLow Then
             If timeImpulse > KorA And timeImpulse < KorB Then
                 puLse = puLse + 1
                 timeImpulse = 0
@@ -649,7 +649,7 @@ Error1:
         End If
 
 
-        If IsHiFrequence Then
+        If IsDsrHigh Then
             Select Case timePause
                 Case Is < KorA
                     Me.txtNonStPause.Text = "МеньшеМин: " + Str(timePause)
@@ -704,17 +704,17 @@ Error1:
 
     Private Sub ActTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles ActTimer.Elapsed
         Dim time As Integer
-        Dim IsHiFrequence As Boolean = False
-        Dim IsLowFrequence As Boolean = False
+        Dim IsDsrHigh As Boolean = False
+        Dim IsDsrLow As Boolean = False
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
         If Me.comPort.DSRHolding Then
-            IsHiFrequence = True
+            IsDsrHigh = True
             timeImpulse = timeImpulse + 1
             Me.lblInd.Visible = True
         Else
-            IsHiFrequence = False
+            IsDsrHigh = False
             Me.lblInd.Visible = False
         End If
 
