@@ -65,7 +65,7 @@ Error1:
         I = 0
         Separator = 0
         flagSeparator = False
-        puLse = 0
+        pulse = 0
         timePause = 0
         timeImpulse = 0
         CodeAll = ""
@@ -90,7 +90,7 @@ Error1:
         Dim time As Integer
         Dim IsDsrLow As Boolean = False
         Dim IsDsrHigh As Boolean = False
-        Me.txtPulse.Text = "Pulse: " + Str(puLse)
+        Me.txtPulse.Text = "Pulse: " + Str(pulse)
         Me.txtImpulse.Text = "Impulse: " + Str(timeImpulse)
         Counter = Counter + 1
         ' Counter counts 10 ms ticks, so dividing by 100 gives whole seconds. For example, 1250
@@ -114,7 +114,7 @@ Error1:
             ' ends the read first whenever digits are pending. The stored entry is then just the
             ' pending pulse count, which may be "0". 1100 ticks is about 11 s.
             If timePause > 1100 And flagSeparator = True Then
-                CodeAll = CodeAll + CStr(puLse)
+                CodeAll = CodeAll + CStr(pulse)
                 Me.txtMsg.Text = CodeAll
                 txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                 Faults(I) = CodeAll
@@ -139,7 +139,7 @@ Error1:
             ElseIf timePause > 600 And CodeAll <> "" And flagSeparator = True Then
                 ' Normal end: more than 600 ticks (about 6 s) of low after the separator while
                 ' digits are pending. The pending pulse count becomes the last digit.
-                CodeAll = CodeAll + CStr(puLse)
+                CodeAll = CodeAll + CStr(pulse)
                 Me.txtMsg.Text = CodeAll
                 txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                 Faults(I) = CodeAll
@@ -171,7 +171,7 @@ Error1:
             ' than KorB ticks, so shorter and longer runs are dropped. timeImpulse is cleared on
             ' every low tick, so only the first low tick after a high run can count it.
             If timeImpulse > KorA And timeImpulse < KorB Then
-                puLse = puLse + 1
+                pulse = pulse + 1
                 timeImpulse = 0
             End If
             timeImpulse = 0
@@ -195,23 +195,23 @@ Error1:
                 Case SredA To SredB
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
-                    puLse = 0
+                    pulse = 0
                 Case DlinA To DlinB
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     Faults(I) = CodeAll
                     CodeAll = ""
                     I = I + 1
-                    puLse = 0
+                    pulse = 0
 
                 Case SeparatA To SeparatB
                     Me.txtPause.Text = "SeparatPause: " + Str(timePause)
@@ -220,7 +220,7 @@ Error1:
                     ' That code is stored and a fixed "010" entry is added after it. Later
                     ' separator pauses just drop the digits in progress.
                     If flagSeparator = False And CodeAll <> "" Then
-                        CodeAll = CodeAll + CStr(puLse)
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                         txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                         Faults(I) = CodeAll
@@ -233,14 +233,14 @@ Error1:
                     End If
 
                     timePause = 0
-                    puLse = 0
+                    pulse = 0
                     CodeAll = ""
                 ' Pauses longer than SeparatB discard the pulses counted so far. Digits already in
                 ' CodeAll are kept.
                 Case Is > SeparatB
                     Me.txtNonStPause.Text = "БольшеМакс " + Str(timePause)
                     timePause = 0
-                    puLse = 0
+                    pulse = 0
 
             End Select
             Me.txtNonStPause.Text = "Середина " + Str(timePause)
@@ -434,7 +434,7 @@ Error1:
         Counter = Counter + 1
         time = Int(Counter / 100)
         Me.lblTimer.Text = time & " сек"
-        Me.txtPulse.Text = "Pulse: " + Str(puLse)
+        Me.txtPulse.Text = "Pulse: " + Str(pulse)
         Me.txtImpulse.Text = "Impulse: " + Str(timeImpulse)
 
 
@@ -452,8 +452,8 @@ Error1:
             ' Engine identification runs once per test, because EngineID is set inside. A first
             ' group of at least two pulses followed by more than 150 ticks (about 1.5 s) of low
             ' gives the engine type. The whole block is skipped when chkWoEngID is checked.
-            If EngineID = False And puLse > 1 And timePause > 150 And chkWoEngID.Checked = False Then
-                Select Case puLse
+            If EngineID = False And pulse > 1 And timePause > 150 And chkWoEngID.Checked = False Then
+                Select Case pulse
                     Case 2
                         Me.txtFaults.Text = "Двигатель 4 цилиндра" + vbNewLine
                     Case 3
@@ -471,26 +471,26 @@ Error1:
                                      "Если тип двигателя определен не правильно, выключите зажигание, отмените тест. Затем запустите его еще раз включив режим 'Без типа двигателя'"
 
                 EngineID = True
-                puLse = 0
+                pulse = 0
             End If
             ' A single pulse after more than 225 ticks (about 2.25 s) of low, before any digit has
             ' been read, triggers the throttle prompt. Goose stops it from repeating.
-            If Goose = False And puLse = 1 And EngineID = True And timePause > 225 And CodeAll = "" Then
+            If Goose = False And pulse = 1 And EngineID = True And timePause > 225 And CodeAll = "" Then
                 Me.txtMessage.Text = "Нажмите на газ до половины и отпустите педаль!!"
                 Goose = True
-                puLse = 0
+                pulse = 0
 
             End If
 
             ' Ends the KOER read after 600 ticks (about 6 s) of low once at least one digit is
             ' collected. The pending pulse count becomes the last digit.
             If timePause > 600 And Len(CodeAll) >= 1 Then
-                CodeAll = CodeAll + CStr(puLse)
+                CodeAll = CodeAll + CStr(pulse)
                 Me.txtMsg.Text = CodeAll
                 KOERFaults(I) = CodeAll
                 CodeAll = ""
                 Me.KOERTimer.Enabled = False
-                puLse = 0
+                pulse = 0
 
                 If chkBal.Checked = True Then
 
@@ -522,7 +522,7 @@ Error1:
 
         If IsDsrLow Then
             If timeImpulse > KorA And timeImpulse < KorB Then
-                puLse = puLse + 1
+                pulse = pulse + 1
                 timeImpulse = 0
             End If
             timeImpulse = 0
@@ -540,23 +540,23 @@ Error1:
                 Case SredA To SredB
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
-                    puLse = 0
+                    pulse = 0
                 Case DlinA To DlinB
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     KOERFaults(I) = CodeAll
                     CodeAll = ""
                     I = I + 1
-                    puLse = 0
+                    pulse = 0
             End Select
             Me.txtNonStPause.Text = "Середина " + Str(timePause)
             timePause = 0
@@ -573,7 +573,7 @@ Error1:
         strKOERFaults = ""
         I = 0
         Separator = 0
-        puLse = 0
+        pulse = 0
         timePause = 0
         timeImpulse = 0
         CodeAll = ""
@@ -624,14 +624,14 @@ Error1:
             timePause = timePause + 1
             ' The balance test ends after 700 ticks (about 7 s) of low, once any pulse or digit
             ' has been seen.
-            If timePause > 700 And (puLse > 0 Or Len(CodeAll) >= 1) Then
+            If timePause > 700 And (pulse > 0 Or Len(CodeAll) >= 1) Then
 
-                CodeAll = CodeAll + CStr(puLse)
+                CodeAll = CodeAll + CStr(pulse)
                 Me.txtMsg.Text = CodeAll
                 Balans(I) = CodeAll
                 CodeAll = ""
                 Me.balansTimer.Enabled = False
-                puLse = 0
+                pulse = 0
                 MsgBox(" Тест баланса цилиндров окончен ")
                 Call ReadCodesBalans()
                 Call Cancel()
@@ -642,7 +642,7 @@ Error1:
 
         If IsDsrLow Then
             If timeImpulse > KorA And timeImpulse < KorB Then
-                puLse = puLse + 1
+                pulse = pulse + 1
                 timeImpulse = 0
             End If
             timeImpulse = 0
@@ -660,26 +660,26 @@ Error1:
                 Case SredA To SredB
                     Me.txtPause.Text = "SredPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
-                    puLse = 0
+                    pulse = 0
                 ' This long pause is capped at 680 ticks instead of DlinB, and there is no
                 ' separator case. A longer pause matches nothing and keeps the current pulse
                 ' count.
                 Case DlinA To 680
                     Me.txtPause.Text = "DlinPause: " + Str(timePause)
                     timePause = 0
-                    If puLse <> 0 Then
-                        CodeAll = CodeAll + CStr(puLse)
+                    If pulse <> 0 Then
+                        CodeAll = CodeAll + CStr(pulse)
                         Me.txtMsg.Text = CodeAll
                     End If
                     txtDebugFaults.Text = txtDebugFaults.Text + CodeAll + vbNewLine
                     Balans(I) = CodeAll
                     CodeAll = ""
                     I = I + 1
-                    puLse = 0
+                    pulse = 0
             End Select
             Me.txtNonStPause.Text = "Середина " + Str(timePause)
             timePause = 0

@@ -24,7 +24,7 @@ Module main
     Public I As Short = 0
     Public Separator As Short = 0
     Public flagSeparator As Boolean = False
-    Public puLse As Integer = 0
+    Public pulse As Integer = 0
     Public EngineID As Boolean = False
     Public Goose As Boolean = False
     Public flagGoose As Boolean = False
