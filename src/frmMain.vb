@@ -474,10 +474,10 @@ Error1:
                 pulse = 0
             End If
             ' A single pulse after more than 225 ticks (about 2.25 s) of low, before any digit has
-            ' been read, triggers the throttle prompt. Goose stops it from repeating.
-            If Goose = False And pulse = 1 And EngineID = True And timePause > 225 And CodeAll = "" Then
+            ' been read, triggers the throttle prompt. GasPrompted stops it from repeating.
+            If GasPrompted = False And pulse = 1 And EngineID = True And timePause > 225 And CodeAll = "" Then
                 Me.txtMessage.Text = "Нажмите на газ до половины и отпустите педаль!!"
-                Goose = True
+                GasPrompted = True
                 pulse = 0
 
             End If
@@ -578,8 +578,8 @@ Error1:
         timeImpulse = 0
         CodeAll = ""
         EngineID = False
-        Goose = False
-        flagGoose = False
+        GasPrompted = False
+        flagGasPrompted = False
         Me.lblTimer.Text = ""
         Me.txtMessage.Text = ""
         Me.cmdCancel.Select()

@@ -26,8 +26,8 @@ Module main
     Public flagSeparator As Boolean = False
     Public pulse As Integer = 0
     Public EngineID As Boolean = False
-    Public Goose As Boolean = False
-    Public flagGoose As Boolean = False
+    Public GasPrompted As Boolean = False
+    Public flagGasPrompted As Boolean = False
     Public strKOEOFaults As String = ""
     Public strKOERFaults As String = ""
 End Module
