@@ -57,8 +57,8 @@ Error1:
     Private Sub cmdKOEOstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKOEOstart.Click
         On Error GoTo Error1
         ' Clears slots 0 to 199 so codes from an earlier run cannot reappear in ReadCodes.
-        For Counter As Int16 = 0 To 199
-            Faults(Counter) = ""
+        For Index As Int16 = 0 To 199
+            Faults(Index) = ""
         Next
         strKOEOFaults = ""
         Me.txtMessage.Text = "Тест KOEO запущен "
@@ -429,7 +429,7 @@ Error1:
     Private Sub KOERTimer_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles KOERTimer.Elapsed
         Dim time As Integer
         Dim IsDsrLow As Boolean = False
-        Dim Counters As Int16
+        Dim Index As Int16
         Dim IsDsrHigh As Boolean = False
         Counter = Counter + 1
         time = Int(Counter / 100)
@@ -500,8 +500,8 @@ Error1:
                     CodeAll = ""
                     I = 0
                     ' Only slots 0 to 10 of Balans are cleared for this test.
-                    For Counters = 0 To 10
-                        Balans(Counters) = ""
+                    For Index = 0 To 10
+                        Balans(Index) = ""
                     Next
                     Me.txtTest.Text = "Баланс  тест  "
                     Me.balansTimer.Enabled = True
@@ -566,9 +566,9 @@ Error1:
     End Sub
 
     Private Sub cmdKOERStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKOERStart.Click
-        Dim Counters As Int16
-        For Counters = 0 To 199
-            KOERFaults(Counters) = ""
+        Dim Index As Int16
+        For Index = 0 To 199
+            KOERFaults(Index) = ""
         Next
         strKOERFaults = ""
         I = 0
