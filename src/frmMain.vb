@@ -592,9 +592,9 @@ Error1:
     End Sub
 
     Private Sub cmdFaultsRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFaultsRec.Click
-        Dim Faults As New FormFaults
+        Dim fmFaults As New FormFaults
         On Error Resume Next
-        Faults.Show()
+        fmFaults.Show()
 
     End Sub
 
