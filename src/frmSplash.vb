@@ -71,7 +71,7 @@ Partial Public Class frmSplash
     End Sub
 
     Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim path As String = System.IO.Directory.GetCurrentDirectory + "\" + "EECIV_faults.txt"
+        Dim path As String = System.IO.Directory.GetCurrentDirectory + "\EECIV_faults.txt"
         If System.IO.File.Exists(path) = False Then
             MsgBox("Файл EECIV_faults.txt не найден!")
             Application.Exit()
